@@ -42,8 +42,8 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 Throw New MissingManifestResourceException("Report definition " & resourceName & " is not in " & assembly.GetName().Name)
             End If
             Using reader As New StreamReader(stream)
-                For Each line As String In reader.ReadToEnd().Split(ControlChars.Lf)
-                    If line.Trim() <> "" Then Sections.Add(New Section(line.Trim()))
+                For Each name As String In reader.ReadToEnd().Split({ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries Or StringSplitOptions.TrimEntries)
+                    Sections.Add(New Section(name))
                 Next
             End Using
         End Sub
