@@ -59,8 +59,7 @@ Public Class CachedP069_RelacaoFaltasInjustificadasPorDiaSemTempo
     
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
         ' The request is never read, so the key is always Nothing.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
     
 End Class

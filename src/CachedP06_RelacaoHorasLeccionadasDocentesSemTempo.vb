@@ -59,8 +59,7 @@ Public Class CachedP06_RelacaoHorasLeccionadasDocentesSemTempo
     
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
         ' Nothing is always returned, so the request does not shape the key.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
     
 End Class

@@ -59,8 +59,7 @@ Public Class CachedP071b_MapaFaltasMedidasCorrectivasSemTempo
     
     Public Overridable Function GetCustomizedCacheKey(request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
         ' The request is not read, so the key is always Nothing.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
     
 End Class

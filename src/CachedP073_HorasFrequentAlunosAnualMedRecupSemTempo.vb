@@ -60,8 +60,7 @@ Public Class CachedP073_HorasFrequentAlunosAnualMedRecupSemTempo
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
         ' The key is always Nothing, whatever the request holds, because the request is never
         ' read.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
     
 End Class

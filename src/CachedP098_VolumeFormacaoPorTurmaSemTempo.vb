@@ -59,8 +59,7 @@ Public Class CachedP098_VolumeFormacaoPorTurmaSemTempo
     
     Public Overridable Function GetCustomizedCacheKey(request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
         ' The request is ignored, so the key is always Nothing.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
     
 End Class
